@@ -1,0 +1,2 @@
+Public Class velvovo_LV_UserValidation
+End Class
